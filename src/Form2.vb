@@ -1,0 +1,22 @@
+Imports System.IO
+Public Class Form2
+
+    Const TXT1_FILE = "txt1file.txt"
+
+    Private Sub 上書きToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書きToolStripMenuItem.Click
+
+        Dim sw As New StreamWriter(Application.StartupPath & "\" & TXT1_FILE)
+        ' WriteLine appends a line break, so each save-then-open cycle adds one.
+        sw.WriteLine(TextBox1.Text)
+        sw.Close()
+
+    End Sub
+
+    Private Sub 開くToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem1.Click
+
+        ' Throws when no save has created the file yet.
+        Dim sr As New StreamReader(Application.StartupPath & "\" & TXT1_FILE)
+        TextBox1.Text = sr.ReadToEnd()
+        sr.Close()
+    End Sub
+End Class
