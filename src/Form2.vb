@@ -6,15 +6,14 @@ Public Class Form2
     Private Sub 上書きToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書きToolStripMenuItem.Click
 
         Dim sw As New StreamWriter(Application.StartupPath & "\" & TXT1_FILE)
-        ' WriteLine appends a line break, so each save-then-open cycle adds one.
-        sw.WriteLine(TextBox1.Text)
+        sw.Write(TextBox1.Text)
         sw.Close()
 
     End Sub
 
     Private Sub 開くToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem1.Click
 
-        ' Throws when no save has created the file yet.
+        If Not File.Exists(Application.StartupPath & "\" & TXT1_FILE) Then Return
         Dim sr As New StreamReader(Application.StartupPath & "\" & TXT1_FILE)
         TextBox1.Text = sr.ReadToEnd()
         sr.Close()
