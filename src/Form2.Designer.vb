@@ -24,8 +24,8 @@ Partial Class Form2
     Private Sub InitializeComponent()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.ファイルToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.開くToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.開くToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.上書きToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -42,25 +42,25 @@ Partial Class Form2
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.開くToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ファイルToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(511, 24)
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
+        'ファイルToolStripMenuItem
+        '
+        Me.ファイルToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.開くToolStripMenuItem, Me.上書きToolStripMenuItem})
+        Me.ファイルToolStripMenuItem.Name = "ファイルToolStripMenuItem"
+        Me.ファイルToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
+        Me.ファイルToolStripMenuItem.Text = "ファイル(&F)"
+        '
         '開くToolStripMenuItem
         '
-        Me.開くToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.開くToolStripMenuItem1, Me.上書きToolStripMenuItem})
         Me.開くToolStripMenuItem.Name = "開くToolStripMenuItem"
-        Me.開くToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
-        Me.開くToolStripMenuItem.Text = "ファイル(&F)"
-        '
-        '開くToolStripMenuItem1
-        '
-        Me.開くToolStripMenuItem1.Name = "開くToolStripMenuItem1"
-        Me.開くToolStripMenuItem1.Size = New System.Drawing.Size(127, 22)
-        Me.開くToolStripMenuItem1.Text = "開く"
+        Me.開くToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
+        Me.開くToolStripMenuItem.Text = "開く"
         '
         '上書きToolStripMenuItem
         '
@@ -87,7 +87,7 @@ Partial Class Form2
     End Sub
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ファイルToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 開くToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 上書きToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

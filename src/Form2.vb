@@ -11,7 +11,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub 開くToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem1.Click
+    Private Sub 開くToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem.Click
 
         If Not File.Exists(Application.StartupPath & "\" & TXT1_FILE) Then Return
         Dim sr As New StreamReader(Application.StartupPath & "\" & TXT1_FILE)

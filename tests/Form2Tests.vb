@@ -24,7 +24,7 @@ Public Class Form2Tests
                 form.TextBox1.Text = saved
                 form.上書きToolStripMenuItem.PerformClick()
                 form.TextBox1.Text = ""
-                form.開くToolStripMenuItem1.PerformClick()
+                form.開くToolStripMenuItem.PerformClick()
                 Assert.Equal(saved, form.TextBox1.Text)
             Next
         End Using
@@ -34,7 +34,7 @@ Public Class Form2Tests
     Public Sub 保存前に開いても文字列はそのまま残る()
         Using form As New Form2()
             form.TextBox1.Text = "入力中の文字"
-            form.開くToolStripMenuItem1.PerformClick()
+            form.開くToolStripMenuItem.PerformClick()
             Assert.Equal("入力中の文字", form.TextBox1.Text)
         End Using
     End Sub
